@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents N81L7 As Label
+    Friend WithEvents N61L2 As Label
+    Friend WithEvents N80L7 As Label
+    Friend WithEvents N71L7 As Label
+    Friend WithEvents N79L7 As Label
+    Friend WithEvents N62L4 As Label
+    Friend WithEvents N70L7 As Label
+    Friend WithEvents N72L4 As Label
+    Friend WithEvents N72L1 As Label
+    Friend WithEvents N81L4 As Label
+    Friend WithEvents N63L1 As Label
+    Friend WithEvents N81L1 As Label
+    Friend WithEvents N80L4 As Label
+    Friend WithEvents N80L1 As Label
+    Friend WithEvents N71L4 As Label
+    Friend WithEvents N79L4 As Label
+    Friend WithEvents N61L7 As Label
+    Friend WithEvents N70L4 As Label
+    Friend WithEvents N62L1 As Label
+    Friend WithEvents N61L4 As Label
+    Friend WithEvents Num81 As Label
+    Friend WithEvents Num72 As Label
+    Friend WithEvents Num80 As Label
+    Friend WithEvents Num63 As Label
+    Friend WithEvents N71L1 As Label
+    Friend WithEvents N79L1 As Label
+    Friend WithEvents Num71 As Label
+    Friend WithEvents N70L1 As Label
+    Friend WithEvents Num79 As Label
+    Friend WithEvents N61L1 As Label
+    Friend WithEvents Num70 As Label
+    Friend WithEvents Num62 As Label
+    Friend WithEvents Num61 As Label
+    Friend WithEvents Button1 As Button
+    Friend WithEvents labelMondai As Label
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Button3 As Button
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label02 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Button4 As Button
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Button5 As Button
+    Friend WithEvents Button6 As Button
+    Friend WithEvents Button7 As Button
+End Class
