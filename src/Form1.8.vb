@@ -655,6 +655,7 @@ Partial Public Class Form1
         Exit Sub
 
 L0:
+        reader.Close()
         MsgBox("問題ファイルに問題ありです")
         On Error GoTo 0
     End Sub
