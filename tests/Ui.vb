@@ -12,6 +12,11 @@ Friend Module Ui
     Public Const Solution As String =
         "534678912672195348198342567859761423426853791713924856961537284287419635345286179"
 
+    ''' <summary>The nine rows of an 81-character board, as a puzzle file holds them.</summary>
+    Public Function Rows(cells As String) As String
+        Return String.Join(vbCrLf, Enumerable.Range(0, 9).Select(Function(r) cells.Substring(r * 9, 9)))
+    End Function
+
     ''' <summary>A fresh Form1 default instance, shown as the program shows it.</summary>
     Public Function NewBoard() As Form1
         numpre.My.MyProject.Forms.Form2 = Nothing
@@ -67,12 +72,10 @@ Friend Module Ui
             Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
     End Sub
 
-    ''' <summary>Picks digit d (10 is the blank picker) and presses the listed cells.</summary>
-    Public Sub Place(f As Form1, d As Integer, ParamArray cells() As Integer)
+    ''' <summary>Picks digit d (10 is the blank picker), then presses cell n.</summary>
+    Public Sub Place(f As Form1, d As Integer, n As Integer)
         Press(Form1.FindControl(f, "Label" & d.ToString))
-        For Each n As Integer In cells
-            Press(Cell(f, n))
-        Next
+        Press(Cell(f, n))
     End Sub
 
     ''' <summary>

@@ -1,0 +1,83 @@
+''' <summary>One test for each job of the main window, driven as a player drives it.</summary>
+Public Class BoardTests
+    <Fact>
+    Public Sub OpeningAPuzzleFilePutsItsGivensOnTheBoard()
+        Dim f As Form1 = Opened(Puzzle)
+        Assert.Equal(Puzzle.Replace(vbCrLf, ""), Board(f))
+        Assert.Equal(Color.Blue, Cell(f, 1).ForeColor)
+        Assert.Equal(Color.Black, Cell(f, 3).ForeColor)
+        Assert.EndsWith("Numpre1.txt", f.labelMondai.Text)
+        Assert.True(f.labelMondai.Visible)
+
+        Dim commas As String = String.Join(vbCrLf, Puzzle.Split({vbCrLf}, StringSplitOptions.None).
+            Select(Function(row) String.Join(",", row.Select(Function(c) If(c = "."c, "", c.ToString)))))
+        Assert.Equal(Board(f), Board(Opened(commas)))
+
+        Dim bad As Form1 = NewBoard()
+        Assert.Equal({"問題ファイルに問題ありです"}, Answering(Sub() bad.Button1.PerformClick(), path:=PuzzleFile("12")))
+    End Sub
+
+    <Fact>
+    Public Sub PlacingADigitStrikesItsNotesAndTheBlankPickerErases()
+        Dim f As Form1 = Opened(Puzzle)
+        f.Button5.PerformClick()
+        For Each n As Integer In {3, 6, 12, 24}
+            Press(Cell(f, n))
+        Next
+        Place(f, 4, 3)
+        Assert.Equal("4", Cell(f, 3).Text)
+        Assert.Equal("", Notes(f, 3))
+        Assert.Equal("268", Notes(f, 6))
+        Assert.Equal("27", Notes(f, 12))
+        Assert.Equal("24", Notes(f, 24))
+
+        Place(f, 2, 1)
+        Assert.Equal("5", Cell(f, 1).Text)
+        Place(f, 10, 3)
+        Assert.Equal("", Cell(f, 3).Text)
+
+        Press(f.Label4)
+        Press(f.Label4)
+        Press(Cell(f, 3))
+        Assert.Equal("", Cell(f, 3).Text)
+
+        Dim g As Form1 = Opened(Rows(".." & Solution.Substring(2)))
+        Place(g, 5, 1)
+        Assert.False(g.Label5.Visible)
+        Assert.True(g.Label3.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub CheckingTheAnswerByButtonAndOnTheLastCell()
+        Dim f As Form1 = Opened(Puzzle)
+        Assert.Equal({"Wrong"}, Answering(Sub() f.Button2.PerformClick()))
+
+        Dim g As Form1 = Opened(Rows("." & Solution.Substring(1)))
+        Assert.Equal({"正解"}, Answering(Sub() Place(g, 5, 1)))
+        Assert.Equal(Color.OrangeRed, Cell(g, 81).BackColor)
+        Assert.Equal({"正解"}, Answering(Sub() g.Button2.PerformClick()))
+
+        Dim swapped As Form1 = Opened(Rows("35." & Solution.Substring(3)))
+        Assert.Equal({"Wrong"}, Answering(Sub() Place(swapped, 4, 3)))
+        Assert.NotEqual(Color.OrangeRed, Cell(swapped, 81).BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub MemoModeTogglesTheNotesOfTheChosenCell()
+        Dim f As Form1 = Opened(Puzzle)
+        f.Button6.PerformClick()
+        Assert.Equal(New Size(16, 16), f.Label5.Size)
+        Press(Cell(f, 11))
+        Press(f.Label5)
+        Assert.Equal("5", Notes(f, 11))
+        Press(f.Label5)
+        Assert.Equal("", Notes(f, 11))
+        Press(f.Label5)
+
+        f.Button4.PerformClick()
+        Assert.Equal(New Rectangle(24 + 4 * 41, 498, 35, 39), f.Label5.Bounds)
+        Assert.Equal("5", Notes(f, 11))
+        f.Button16.PerformClick()
+        Assert.Equal("", Notes(f, 11))
+    End Sub
+End Class
