@@ -80,4 +80,77 @@ Public Class BoardTests
         f.Button16.PerformClick()
         Assert.Equal("", Notes(f, 11))
     End Sub
+
+    <Fact>
+    Public Sub SnapshotsKeepTheBoardAndAPictureBringsItBack()
+        Dim f As Form1 = Opened(Puzzle)
+        Place(f, 4, 3)
+        f.Button8.PerformClick()
+        Place(f, 6, 4)
+        f.Button8.PerformClick()
+        Place(f, 8, 6)
+        f.Button8.PerformClick()
+        Assert.True(f.PictureBox3.Visible)
+        Assert.False(f.PictureBox4.Visible)
+        Place(f, 2, 24)
+
+        Assert.Empty(Answering(Sub() ClickOn(f.PictureBox3)))
+        Assert.Equal("", Cell(f, 24).Text)
+        Assert.Equal("8", Cell(f, 6).Text)
+        Assert.False(f.PictureBox3.Visible)
+
+        Assert.Single(Answering(Sub() ClickOn(f.PictureBox1), yes:=False))
+        Assert.Equal("8", Cell(f, 6).Text)
+        Assert.Single(Answering(Sub() ClickOn(f.PictureBox1)))
+        Assert.Equal("4", Cell(f, 3).Text)
+        Assert.Equal("", Cell(f, 4).Text)
+
+        For i As Integer = 1 To 11
+            f.Button8.PerformClick()
+        Next
+        Assert.True(f.PictureBox10.Visible)
+        Assert.Equal(11, f.SnapID)
+    End Sub
+
+    <Fact>
+    Public Sub UndoPutsBackTheLastChangedCells()
+        Dim f As Form1 = Opened(Puzzle)
+        Place(f, 4, 3)
+        Place(f, 6, 4)
+        f.Button9.PerformClick()
+        Assert.Equal("", Cell(f, 4).Text)
+        Assert.Equal("4", Cell(f, 3).Text)
+        f.Button9.PerformClick()
+        Assert.Equal("", Cell(f, 3).Text)
+    End Sub
+
+    <Fact>
+    Public Sub ResetAsksThenReloadsThePuzzleFileOrForm2sPuzzle()
+        Dim f As Form1 = Opened(Puzzle)
+        Place(f, 4, 3)
+        Assert.Single(Answering(Sub() f.Button10.PerformClick(), yes:=False))
+        Assert.Equal("4", Cell(f, 3).Text)
+        Answering(Sub() f.Button10.PerformClick())
+        Assert.Equal(Puzzle.Replace(vbCrLf, ""), Board(f))
+
+        Dim g As Form1 = NewBoard()
+        g.Button3.PerformClick()
+        numpre.My.MyProject.Forms.Form2.TextBox1.Text = Puzzle
+        numpre.My.MyProject.Forms.Form2.Button1.PerformClick()
+        Place(g, 4, 3)
+        Answering(Sub() g.Button10.PerformClick())
+        Assert.Equal(Puzzle.Replace(vbCrLf, ""), Board(g))
+    End Sub
+
+    <Fact>
+    Public Sub ClearAllColorClearsThePaintedRun()
+        Dim f As Form1 = Opened(Puzzle)
+        Press(Cell(f, 3))
+        Press(Cell(f, 6))
+        Assert.Equal(Color.YellowGreen, Cell(f, 4).BackColor)
+        f.Button11.PerformClick()
+        For Each n As Integer In {3, 4, 6}
+            Assert.Equal(Color.White, Cell(f, n).BackColor)
+        Next
+    End Sub
 End Class

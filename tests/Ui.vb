@@ -68,8 +68,23 @@ Friend Module Ui
 
     ''' <summary>Presses the mouse on a cell or picker label, which runs its MouseDown handler.</summary>
     Public Sub Press(c As Control)
-        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).
-            Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
+        Raise(c, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+    End Sub
+
+    ''' <summary>Clicks a control that has no PerformClick, such as a snapshot picture.</summary>
+    Public Sub ClickOn(c As Control)
+        Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Private Sub Raise(c As Control, method As String, e As EventArgs)
+        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
+    End Sub
+
+    ''' <summary>Shows exactly the given note digits on cell n.</summary>
+    Public Sub SetNotes(f As Form1, n As Integer, digits As String)
+        For d As Integer = 1 To 9
+            Note(f, n, d).Visible = digits.Contains(d.ToString)
+        Next
     End Sub
 
     ''' <summary>Picks digit d (10 is the blank picker), then presses cell n.</summary>
@@ -91,8 +106,8 @@ Friend Module Ui
                     Dim text As FieldInfo = dlg.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                     If text IsNot Nothing Then
                         seen.Add(CStr(text.GetValue(dlg)))
-                        Dim buttons = dlg.Controls.OfType(Of Button).Select(Function(b) b.DialogResult).ToList()
-                        dlg.DialogResult = If(buttons.Contains(DialogResult.Yes), If(yes, DialogResult.Yes, DialogResult.No), DialogResult.OK)
+                        Dim buttons As Object = dlg.GetType().GetField("msgbox_buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dlg)
+                        dlg.DialogResult = If(CType(buttons, MessageBoxButtons) = MessageBoxButtons.YesNo, If(yes, DialogResult.Yes, DialogResult.No), DialogResult.OK)
                     ElseIf dlg.GetType().Name = "DialogForm" Then
                         dlg.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = path
                         dlg.AcceptButton.PerformClick()
