@@ -17,7 +17,7 @@ Partial Public Class Form1
     Public UndoMemoColor(100)
     Public UndoMemoValue(100) As String
     Public SnapPointer(10) As Integer
-    Public MemoMemoL(10) As String
+    Public MemoMemoL(11) As String
     Public LabelMemo(81) As String
     Public TempMemo(9) As String
     ''' <summary>

@@ -182,12 +182,11 @@ Partial Public Class Form1
                         ClearColor()
                     Else
                         ClearColor()
-                        ' sNum holds cell numbers as strings. Slots 1 to 8 start as "" so
-                        ' IsNumeric skips unused ones, and only the first eight matching cells are
-                        ' highlighted.
+                        ' sNum holds cell numbers as strings. Slots 1 to 9 start as "" so
+                        ' IsNumeric skips unused ones, and every matching cell is highlighted.
                         Dim sNum(9) As String
                         Dim searchLen As Integer
-                        For i As Integer = 1 To 8
+                        For i As Integer = 1 To 9
                             sNum(i) = ""
                         Next
                         searchLen = 0
@@ -201,7 +200,7 @@ Partial Public Class Form1
                                 sNum(searchLen) = i
                             End If
                         Next
-                        For i = 1 To 8
+                        For i = 1 To 9
                             If IsNumeric(sNum(i)) Then
                                 ChangeBC(CInt(sNum(i)))
                             End If
@@ -450,7 +449,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' NakedT comes back as 2 when nothing was removed and 1 when a candidate was removed; any
-    ''' removal also sets the NakedP field to 0. Here NakedT is the ByRef parameter, which hides the
+    ''' removal also sets the NakedP and NakedQ fields to 0. Here NakedT is the ByRef parameter, which hides the
     ''' field of the same name.
     ''' </summary>
     Public Sub CheckNakedTriple(ByRef NakedT As Integer)
@@ -507,6 +506,7 @@ Partial Public Class Form1
                             If Cx <> LabelMemo(n) Then
                                 NakedT = 1
                                 NakedP = 0
+                                NakedQ = 0
                             End If
                         End If
                     Next
@@ -553,6 +553,7 @@ Partial Public Class Form1
                             If Cx <> LabelMemo(n) Then
                                 NakedT = 1
                                 NakedP = 0
+                                NakedQ = 0
                             End If
                         End If
                     Next

@@ -471,7 +471,7 @@ Partial Public Class Form1
         Dim By As Double
         Dim I As Double
         Dim Y As Double
-        Bx = (N - 1) Mod 9 * 47 + 19
+        Bx = ((N - 1) Mod 9) * 47 + 19
         By = Math.Truncate((N - 1) / 9) * 49 + 32
 
 
@@ -486,7 +486,7 @@ Partial Public Class Form1
                 LblObj.BackColor = Color.White
             End If
 
-            LblObj.Location = New Point(Bx + I Mod 3 * 16, By + Y * 16)
+            LblObj.Location = New Point(Bx + (I Mod 3) * 16, By + Y * 16)
         Next
     End Sub
 
@@ -515,7 +515,7 @@ Partial Public Class Form1
             OBJ.Size = New Size(16, 16)
             OBJ.Font = New Font("Yu Gothic UI", 9, FontStyle.Bold)
             Y = Math.Truncate(I / 3)
-            OBJ.Location = New Point(180 + I Mod 3 * 16, 500 + Y * 16)
+            OBJ.Location = New Point(180 + (I Mod 3) * 16, 500 + Y * 16)
         Next
 
         ClearColor()
@@ -775,8 +775,8 @@ Partial Public Class Form1
             End If
         Next
         Application.DoEvents()
-        ' The undo pointer comes from slot SSID - 1 of SnapPointer, not slot SSID.
-        Pointer = SnapPointer(SSID - 1)
+        ' The undo pointer stored with snapshot SSID comes back with it.
+        Pointer = SnapPointer(SSID)
         SnapID = SSID
 
         CheckTotal()

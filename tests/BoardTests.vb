@@ -66,8 +66,9 @@ Public Class BoardTests
     Public Sub MemoModeTogglesTheNotesOfTheChosenCell()
         Dim f As Form1 = Opened(Puzzle)
         f.Button6.PerformClick()
-        Assert.Equal(New Size(16, 16), f.Label5.Size)
+        Assert.Equal(New Rectangle(196, 516, 16, 16), f.Label5.Bounds)
         Press(Cell(f, 11))
+        Assert.Equal(New Point(82, 97), f.Label5.Location)
         Press(f.Label5)
         Assert.Equal("5", Notes(f, 11))
         Press(f.Label5)
@@ -110,6 +111,8 @@ Public Class BoardTests
         Next
         Assert.True(f.PictureBox10.Visible)
         Assert.Equal(11, f.SnapID)
+        Place(f, 6, 4)
+        Assert.Equal("6", Cell(f, 4).Text)
     End Sub
 
     <Fact>
@@ -117,6 +120,18 @@ Public Class BoardTests
         Dim f As Form1 = Opened(Puzzle)
         Place(f, 4, 3)
         Place(f, 6, 4)
+        f.Button9.PerformClick()
+        Assert.Equal("", Cell(f, 4).Text)
+        Assert.Equal("4", Cell(f, 3).Text)
+        f.Button9.PerformClick()
+        Assert.Equal("", Cell(f, 3).Text)
+
+        Place(f, 4, 3)
+        f.Button8.PerformClick()
+        Place(f, 6, 4)
+        f.Button8.PerformClick()
+        Place(f, 8, 6)
+        ClickOn(f.PictureBox2)
         f.Button9.PerformClick()
         Assert.Equal("", Cell(f, 4).Text)
         Assert.Equal("4", Cell(f, 3).Text)

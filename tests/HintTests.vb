@@ -30,6 +30,11 @@ Public Class HintTests
         Press(Cell(f, 3))
         Assert.Equal("124", Notes(f, 3))
         Assert.Equal("2468", Notes(f, 6))
+        Dim nines As Form1 = Opened(Rows("5." & Solution.Substring(2)))
+        nines.Button5.PerformClick()
+        nines.Button5.PerformClick()
+        Press(Cell(nines, 1))
+        Assert.Equal(9, Enumerable.Range(1, 81).Count(Function(n) Cell(nines, n).BackColor = Color.Yellow))
 
         f.Button5.PerformClick()
         Assert.Equal("補助レベル 3", f.Label11.Text)
@@ -90,5 +95,57 @@ Public Class HintTests
         SetNotes(h, 41, "")
         Dim said As List(Of String) = Answering(Sub() h.Button15.PerformClick())
         Assert.Equal({"Box 41 label表示数=0 赤 Label=0", "NG"}, said)
+    End Sub
+
+    ''' <summary>An empty board whose candidate strings are set cell by cell, as StrMemo leaves them.</summary>
+    Private Shared Function Candidates(ParamArray cells() As Object) As Form1
+        Dim f As Form1 = NewBoard()
+        f.StrMemo()
+        For i As Integer = 0 To cells.Length - 1 Step 2
+            f.LabelMemo(CInt(cells(i))) = CStr(cells(i + 1))
+        Next
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub ANakedPairStrikesItsDigitsFromTheRestOfItsRowColumnAndBox()
+        Dim f As Form1 = Candidates(37, "12", 38, "12", 45, "129", 5, "34", 77, "34", 50, "345", 61, "67", 81, "67", 71, "678")
+        f.CheckNakedPair(f.NakedP)
+        Assert.Equal({"9", "5", "8"}, {f.LabelMemo(45), f.LabelMemo(50), f.LabelMemo(71)})
+        Assert.Equal({"12", "34", "67"}, {f.LabelMemo(38), f.LabelMemo(77), f.LabelMemo(81)})
+        Assert.Equal(1, f.NakedP)
+        f.CheckNakedPair(f.NakedP)
+        Assert.Equal(2, f.NakedP)
+    End Sub
+
+    <Fact>
+    Public Sub ANakedTripleStrikesItsDigitsFromTheRestOfItsRowColumnAndBox()
+        Dim f As Form1 = Candidates(37, "12", 38, "23", 39, "13", 45, "1234")
+        f.NakedQ = 2
+        f.CheckNakedTriple(f.NakedT)
+        Assert.Equal("4", f.LabelMemo(45))
+        Assert.Equal(0, f.NakedQ)
+
+        Dim g As Form1 = Candidates(5, "45", 14, "56", 23, "46", 77, "4567")
+        g.NakedQ = 2
+        g.CheckNakedTriple(g.NakedT)
+        Assert.Equal("7", g.LabelMemo(77))
+        Assert.Equal(0, g.NakedQ)
+
+        Dim h As Form1 = Candidates(61, "78", 71, "89", 81, "79", 63, "6789")
+        h.CheckNakedTriple(h.NakedT)
+        Assert.Equal("6", h.LabelMemo(63))
+        Assert.Equal(1, h.NakedT)
+    End Sub
+
+    <Fact>
+    Public Sub ANakedQuadStrikesItsDigitsFromTheRestOfItsRowColumnAndBox()
+        Dim f As Form1 = Candidates(37, "12", 38, "23", 39, "34", 40, "14", 45, "12345",
+                                    5, "56", 14, "67", 23, "78", 32, "58", 77, "56789",
+                                    61, "12", 62, "23", 70, "34", 80, "14", 81, "12349")
+        f.CheckNakedQuad(f.NakedQ)
+        Assert.Equal({"5", "9", "9"}, {f.LabelMemo(45), f.LabelMemo(77), f.LabelMemo(81)})
+        Assert.Equal("12", f.LabelMemo(61))
+        Assert.Equal(1, f.NakedQ)
     End Sub
 End Class
