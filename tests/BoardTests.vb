@@ -45,6 +45,8 @@ Public Class BoardTests
         Place(g, 5, 1)
         Assert.False(g.Label5.Visible)
         Assert.True(g.Label3.Visible)
+        Place(g, 10, 1)
+        Assert.True(g.Label5.Visible)
     End Sub
 
     <Fact>
@@ -118,6 +120,8 @@ Public Class BoardTests
     <Fact>
     Public Sub UndoPutsBackTheLastChangedCells()
         Dim f As Form1 = Opened(Puzzle)
+        f.Button9.PerformClick()
+        Assert.Equal(Puzzle.Replace(vbCrLf, ""), Board(f))
         Place(f, 4, 3)
         Place(f, 6, 4)
         f.Button9.PerformClick()

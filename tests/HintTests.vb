@@ -52,6 +52,9 @@ Public Class HintTests
         For i As Integer = 1 To 3
             f.Button5.PerformClick()
         Next
+        Press(Cell(f, 1))
+        Assert.Equal("5", Cell(f, 25).Text)
+        Assert.Equal(Color.Red, Cell(f, 25).BackColor)
         Assert.Equal({"正解"}, Answering(Sub() Press(Cell(f, 3))))
         Assert.Equal(Solution, Board(f))
     End Sub
@@ -80,6 +83,16 @@ Public Class HintTests
         Assert.Equal("3", Notes(f, 3))
         Assert.Equal(Color.Red, Note(f, 3, 3).BackColor)
         Assert.False(f.Button12.Visible Or f.Button13.Visible Or f.Button14.Visible Or f.Button15.Visible)
+
+        Dim e As Form1 = NewBoard()
+        e.Button5.PerformClick()
+        e.Button5.PerformClick()
+        e.Button12.PerformClick()
+        e.Button13.PerformClick()
+        Assert.True(e.Button14.Visible)
+        e.Button14.PerformClick()
+        Assert.False(e.Button12.Visible Or e.Button13.Visible Or e.Button14.Visible)
+        Assert.True(e.Button15.Visible)
 
         Dim g As Form1 = Opened(Puzzle)
         g.Button5.PerformClick()
