@@ -449,8 +449,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' NakedT comes back as 2 when nothing was removed and 1 when a candidate was removed; any
-    ''' removal also sets the NakedP and NakedQ fields to 0. Here NakedT is the ByRef parameter, which hides the
-    ''' field of the same name.
+    ''' removal also sets the NakedP and NakedQ fields to 0. Here NakedT is the ByRef parameter, which
+    ''' hides the field of the same name.
     ''' </summary>
     Public Sub CheckNakedTriple(ByRef NakedT As Integer)
         Dim strSum As String = ""
