@@ -584,8 +584,8 @@ Partial Public Class Form1
             'OKボタンがクリックされたとき、選択されたファイル名を表示する
             Mondai = ofd.FileName
             ReadMondai(Mondai)
-            Dim ShukiFile() As String = Split(Mondai, "\")
-            ' Shows only the part of the path after the last backslash. ReadMondai handles its own
+            Dim ShukiFile() As String = Split(Mondai, IO.Path.DirectorySeparatorChar)
+            ' Shows only the part of the path after the last separator. ReadMondai handles its own
             ' errors, so this runs even when loading failed.
             labelMondai.Text = ShukiFile(ShukiFile.Length - 1)
             labelMondai.Visible = True

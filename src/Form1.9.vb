@@ -487,6 +487,7 @@ Partial Public Class Form1
             End If
 
             LblObj.Location = New Point(Bx + (I Mod 3) * 16, By + Y * 16)
+            LblObj.BringToFront()
         Next
     End Sub
 
@@ -553,7 +554,7 @@ Partial Public Class Form1
                 sw.Close()
                 fs.Close()
                 Button7.Visible = False
-                R = Split(theSFD.FileName, "\")
+                R = Split(theSFD.FileName, IO.Path.DirectorySeparatorChar)
                 labelMondai.Text = R(R.Length - 1)
                 labelMondai.Visible = True
                 Mondai = theSFD.FileName

@@ -6,7 +6,7 @@ Public Class BoardTests
         Assert.Equal(Puzzle.Replace(vbCrLf, ""), Board(f))
         Assert.Equal(Color.Blue, Cell(f, 1).ForeColor)
         Assert.Equal(Color.Black, Cell(f, 3).ForeColor)
-        Assert.EndsWith("Numpre1.txt", f.labelMondai.Text)
+        Assert.Equal("Numpre1.txt", f.labelMondai.Text)
         Assert.True(f.labelMondai.Visible)
 
         Dim commas As String = String.Join(vbCrLf, Puzzle.Split({vbCrLf}, StringSplitOptions.None).

@@ -33,6 +33,7 @@ Public Class StartTests
         Assert.Equal(Color.Blue, Cell(f, 1).ForeColor)
         Assert.Equal(Color.Black, Cell(f, 3).ForeColor)
         Assert.Equal("", f.Mondai)
+        Assert.False(f.labelMondai.Visible)
         Assert.True(f.Button7.Visible)
         Assert.True(entry.Visible)
 
@@ -51,6 +52,7 @@ Public Class StartTests
         Answering(Sub() f.Button7.PerformClick(), path:=path)
         Assert.Equal(Puzzle, IO.File.ReadAllText(path))
         Assert.Equal(path, f.Mondai)
+        Assert.Equal(IO.Path.GetFileName(path), f.labelMondai.Text)
         Assert.False(f.Button7.Visible)
         Assert.True(entry.IsDisposed)
 
