@@ -222,6 +222,8 @@ Partial Public Class Form1
             For i = RedI To RedI + 8
                 Dim sendo As Control = FindControl(Me, "Num" & i.ToString)
                 If sendo.Text = Suuji Then
+                    ' The unit already holds Suuji: Dark is set past 1 so that nothing is placed.
+                    Dark = 2
                     Exit For
                 End If
                 If sendo.BackColor <> Color.YellowGreen Then
@@ -260,6 +262,7 @@ Partial Public Class Form1
             For i = RedI To 81 Step 9
                 Dim sendo As Control = FindControl(Me, "Num" & i.ToString)
                 If sendo.Text = Suuji Then
+                    Dark = 2
                     Exit For
                 End If
                 If sendo.BackColor <> Color.YellowGreen Then
@@ -295,6 +298,7 @@ Partial Public Class Form1
                 For i = RedJ To RedJ + 2
                     Dim sendo As Control = FindControl(Me, "Num" & i.ToString)
                     If sendo.Text = Suuji Then
+                        Dark = 2
                         Exit For
                     End If
                     If sendo.BackColor <> Color.YellowGreen Then
@@ -312,6 +316,7 @@ Partial Public Class Form1
                 For i = RedJ + 9 To RedJ + 11
                     Dim sendo As Control = FindControl(Me, "Num" & i.ToString)
                     If sendo.Text = Suuji Then
+                        Dark = 2
                         Exit For
                     End If
                     If sendo.BackColor <> Color.YellowGreen Then
@@ -327,6 +332,7 @@ Partial Public Class Form1
                 For i = RedJ + 18 To RedJ + 20
                     Dim sendo As Control = FindControl(Me, "Num" & i.ToString)
                     If sendo.Text = Suuji Then
+                        Dark = 2
                         Exit For
                     End If
                     If sendo.BackColor <> Color.YellowGreen Then
@@ -726,16 +732,20 @@ L0:
         For i = 1 To 9
             Dim tate As String
             tate = ""
+            Dim block As String
+            block = ""
             For j = i * 9 - 8 To i * 9
 
                 Dim sendo As Control = FindControl(Me, "Num" & j.ToString)
                 tate = tate & sendo.Text
+                ' block collects block i three cells per row; block 5, for example, is 31-33, 40-42, 49-51.
+                block = block & FindControl(Me, "Num" & (((i - 1) \ 3) * 27 + ((i - 1) Mod 3) * 3 + ((j - i * 9 + 8) \ 3) * 9 + (j - 1) Mod 3 + 1).ToString).Text
             Next
             For k = 1 To 9
                 ' The count of digit k is the drop in length after removing it. For example,
                 ' "123456789" without "5" is 8 long, a count of 1. A blank cell leaves some digit
                 ' at 0, and a repeat gives 2.
-                If tate.Length - tate.Replace(k.ToString, "").Length <> 1 Then
+                If tate.Length - tate.Replace(k.ToString, "").Length <> 1 Or block.Length - block.Replace(k.ToString, "").Length <> 1 Then
                     wrong = 1
                     Exit Sub
                 End If

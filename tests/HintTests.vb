@@ -57,6 +57,15 @@ Public Class HintTests
         Assert.Equal(Color.Red, Cell(f, 25).BackColor)
         Assert.Equal({"正解"}, Answering(Sub() Press(Cell(f, 3))))
         Assert.Equal(Solution, Board(f))
+
+        Dim dots As String = New String("."c, 54)
+        For Each held As String In {".23456789.................." & dots,
+                                    ".........2........3........4........5........6........7........8........9........",
+                                    "923.......45......678......" & dots}
+            Dim g As Form1 = Opened(Rows(held))
+            g.CheckNext("9")
+            Assert.Equal(held, Board(g))
+        Next
     End Sub
 
     <Fact>
