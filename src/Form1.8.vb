@@ -738,7 +738,8 @@ L0:
 
                 Dim sendo As Control = FindControl(Me, "Num" & j.ToString)
                 tate = tate & sendo.Text
-                ' block collects block i three cells per row; block 5, for example, is 31-33, 40-42, 49-51.
+                ' block collects block i three cells per row; block 5, for example, is 31-33,
+                ' 40-42 and 49-51.
                 block = block & FindControl(Me, "Num" & (((i - 1) \ 3) * 27 + ((i - 1) Mod 3) * 3 + ((j - i * 9 + 8) \ 3) * 9 + (j - 1) Mod 3 + 1).ToString).Text
             Next
             For k = 1 To 9
