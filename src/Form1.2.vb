@@ -1,10 +1,6 @@
 Option Explicit On
 Option Infer On
 
-Imports System.Drawing.Drawing2D
-Imports numpre.Form1
-Imports numpre.Module1
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,9 +1,3 @@
-Imports System.Buffers
-Imports System.ComponentModel.Design
-Imports System.Drawing.Text
-Imports System.Reflection.Metadata.Ecma335
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
