@@ -724,14 +724,14 @@ L0:
         Dim i, j, k As Integer
 
         For i = 1 To 9
-            Dim tate As String
-            tate = ""
+            Dim yoko As String
+            yoko = ""
             Dim block As String
             block = ""
             For j = i * 9 - 8 To i * 9
 
                 Dim sendo As Control = FindControl(Me, "Num" & j.ToString)
-                tate = tate & sendo.Text
+                yoko = yoko & sendo.Text
                 ' block collects block i three cells per row; block 5, for example, is 31-33,
                 ' 40-42 and 49-51.
                 block = block & FindControl(Me, "Num" & (((i - 1) \ 3) * 27 + ((i - 1) Mod 3) * 3 + ((j - i * 9 + 8) \ 3) * 9 + (j - 1) Mod 3 + 1).ToString).Text
@@ -740,23 +740,23 @@ L0:
                 ' The count of digit k is the drop in length after removing it. For example,
                 ' "123456789" without "5" is 8 long, a count of 1. A blank cell leaves some digit
                 ' at 0, and a repeat gives 2.
-                If tate.Length - tate.Replace(k.ToString, "").Length <> 1 Or block.Length - block.Replace(k.ToString, "").Length <> 1 Then
+                If yoko.Length - yoko.Replace(k.ToString, "").Length <> 1 Or block.Length - block.Replace(k.ToString, "").Length <> 1 Then
                     wrong = 1
                     Exit Sub
                 End If
             Next
         Next
-        'yoko
+        'tate
         For j = 1 To 9
-            Dim yoko As String
-            yoko = ""
+            Dim tate As String
+            tate = ""
             ' j, j+9, up to j+72 walks one column; for j = 2 that is cells 2, 11, up to 74.
             For i = j To j + 72 Step 9
                 Dim sendo As Control = FindControl(Me, "Num" & i.ToString)
-                yoko = yoko & sendo.Text
+                tate = tate & sendo.Text
             Next
             For k = 1 To 9
-                If yoko.Length - yoko.Replace(k.ToString, "").Length <> 1 Then
+                If tate.Length - tate.Replace(k.ToString, "").Length <> 1 Then
                     wrong = 1
                     Exit Sub
                 End If
