@@ -160,37 +160,37 @@ Partial Public Class Form1
     Sub CheckPossibleNumber(TBN As Integer, Blo As Integer, ByRef suuji As String)
 
         '入力可能な数字を検索   
-        Dim yyy(8) As String
-        yyy(0) = "1"
-        yyy(1) = "2"
-        yyy(2) = "3"
-        yyy(3) = "4"
-        yyy(4) = "5"
-        yyy(5) = "6"
-        yyy(6) = "7"
-        yyy(7) = "8"
-        yyy(8) = "9"
+        Dim Digits(8) As String
+        Digits(0) = "1"
+        Digits(1) = "2"
+        Digits(2) = "3"
+        Digits(3) = "4"
+        Digits(4) = "5"
+        Digits(5) = "6"
+        Digits(6) = "7"
+        Digits(7) = "8"
+        Digits(8) = "9"
 
         suuji = "" 'この時点での入力可能な数字
         Dim Jj As Integer
-        ' tmp4 is the 1-based column. Cell 20 gives 20 Mod 9 = 2. Multiples of 9 give 0, which
+        ' C is the 1-based column. Cell 20 gives 20 Mod 9 = 2. Multiples of 9 give 0, which
         ' must become 9.
-        Dim tmp4 As Integer = TBN Mod 9
-        If tmp4 = 0 Then tmp4 = 9
+        Dim C As Integer = TBN Mod 9
+        If C = 0 Then C = 9
 
-        ' For cell 20 with tmp4 = 2, this covers cells 19 to 27.
-        For Num = TBN - tmp4 + 1 To TBN + (9 - tmp4) 'ヨコ列
+        ' For cell 20 with C = 2, this covers cells 19 to 27.
+        For Num = TBN - C + 1 To TBN + (9 - C) 'ヨコ列
             Dim obj As Control = FindControl(Me, "Num" + Num.ToString)
-            ' Any numeric cell text must be a single digit 1–9, because it indexes yyy directly.
+            ' Any numeric cell text must be a single digit 1–9, because it indexes Digits directly.
             If IsNumeric(obj.Text) = True Then    '＃ヨコ列に数字があったら・・・
-                yyy(CDbl(obj.Text) - 1) = ""  'それを以降除外
+                Digits(CDbl(obj.Text) - 1) = ""  'それを以降除外
             End If
         Next
 
-        For Num = tmp4 To tmp4 + 72 Step 9 'タテ列  
+        For Num = C To C + 72 Step 9 'タテ列  
             Dim obj As Control = FindControl(Me, "Num" + Num.ToString)
             If IsNumeric(obj.Text) = True Then    '＃タテ列に数字があったら・・・
-                yyy(CDbl(obj.Text) - 1) = ""  'それを以降除外
+                Digits(CDbl(obj.Text) - 1) = ""  'それを以降除外
             End If
         Next
 
@@ -221,49 +221,49 @@ Partial Public Class Form1
         For Num = Jj * 3 + 1 To Jj * 3 + 3 'ブロック列
             Dim obj As Control = FindControl(Me, "Num" + Num.ToString)
             If IsNumeric(obj.Text) = True Then    '＃ブロック列に数字があったら・・
-                yyy(CDbl(obj.Text) - 1) = ""  'それを以降除外
+                Digits(CDbl(obj.Text) - 1) = ""  'それを以降除外
             End If
         Next
 
         For Num = Jj * 3 + 10 To Jj * 3 + 12 'ブロック列
             Dim obj As Control = FindControl(Me, "Num" + Num.ToString)
             If IsNumeric(obj.Text) = True Then    '＃ブロック列に数字があったら・・
-                yyy(CDbl(obj.Text) - 1) = ""  'それを以降除外
+                Digits(CDbl(obj.Text) - 1) = ""  'それを以降除外
             End If
         Next
         For Num = Jj * 3 + 19 To Jj * 3 + 21 'ブロック列
             Dim obj As Control = FindControl(Me, "Num" + Num.ToString)
             If IsNumeric(obj.Text) = True Then    '＃ブロック列に数字があったら・・
-                yyy(CDbl(obj.Text) - 1) = ""  'それを以降除外
+                Digits(CDbl(obj.Text) - 1) = ""  'それを以降除外
             End If
         Next
 
         For i As Integer = 0 To 8
-            suuji = suuji + yyy(i)  '入力可能な数字
+            suuji = suuji + Digits(i)  '入力可能な数字
         Next
     End Sub
 
     Sub ChangeBC(b As Integer)
 
-        Dim K As Integer
-        Dim T As Integer
-
         Dim L As Integer
+        Dim C As Integer
 
-        GetLandC(b, K, T, L)
+        Dim Mx As Integer
 
-        ' K is used as the 1-based row here. Row 3 covers cells 19 to 27.
-        For i As Integer = K * 9 - 8 To K * 9
+        GetLandC(b, L, C, Mx)
+
+        ' L is the 1-based row. Row 3 covers cells 19 to 27.
+        For i As Integer = L * 9 - 8 To L * 9
             FindControl(Me, "Num" + i.ToString).BackColor = Color.YellowGreen
         Next
 
-        ' T is used as the 1-based column, and L below as the block number.
-        For i As Integer = T To T + 72 Step 9
+        ' C is the 1-based column, and Mx below the block number.
+        For i As Integer = C To C + 72 Step 9
             FindControl(Me, "Num" + i.ToString).BackColor = Color.YellowGreen
         Next
 
         Dim Jj As Integer
-        Select Case L
+        Select Case Mx
             Case 1
                 Jj = 0
             Case 2
@@ -295,7 +295,7 @@ Partial Public Class Form1
         Next
         ' The selected cell is coloured last so that it stays yellow. The row, column and block
         ' loops above all include it and would otherwise leave it YellowGreen.
-        FindControl(Me, "Num" + ((K - 1) * 9 + T).ToString).BackColor = Color.Yellow
+        FindControl(Me, "Num" + ((L - 1) * 9 + C).ToString).BackColor = Color.Yellow
     End Sub
 
     Public Sub ClearColor()

@@ -40,9 +40,9 @@ Partial Public Class Form1
     End Sub
 
     Public Sub ProcThis(N As Integer)
-        Dim NumP1 As Integer
         Dim L As Integer
-        Dim c As Integer
+        Dim C As Integer
+        Dim Mx As Integer
         Dim PossiB As String = ""
         Dim JudgeRed As Integer
         Dim PreS As String = ""
@@ -83,9 +83,9 @@ Partial Public Class Form1
         If JudgeRed = 1 Then
             Exit Sub
         End If
-        ' The fourth output is the box number, the same slot CheckZenMasu passes as Mx; c is later
-        ' handed to CheckPossibleNumber.
-        GetLandC(N, NumP1, L, c)
+        ' The fourth output is the box number, named Mx as in CheckZenMasu; it is later handed to
+        ' CheckPossibleNumber.
+        GetLandC(N, L, C, Mx)
         Dim InSuujiA As String = memoF.Text.Trim
         If InMode = 1 Then
         Else
@@ -223,7 +223,7 @@ Partial Public Class Form1
                             Exit Sub
                         End If
                     Next
-                    CheckPossibleNumber(N, c, PossiB)
+                    CheckPossibleNumber(N, Mx, PossiB)
                     For i = 1 To 9
                         If PossiB.Contains(i.ToString) Then
                             FindControl(Me, "N" & N.ToString & "L" & i.ToString).Visible = True
