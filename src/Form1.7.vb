@@ -46,10 +46,10 @@ Partial Public Class Form1
         Dim PossiB As String = ""
         Dim JudgeRed As Integer
         Dim PreS As String = ""
-        Dim memoF As Control
+        Dim Cell As Control
         Dim sC As Control
 
-        memoF = FindControl(Me, "Num" & N.ToString)
+        Cell = FindControl(Me, "Num" & N.ToString)
         ' The sound plays synchronously, so every click waits for it to finish before the board
         ' changes.
         Dim strR As System.IO.Stream = My.Resources.Resource1.putting_a_mobile_phone
@@ -57,7 +57,7 @@ Partial Public Class Form1
         sndPlayer.PlaySync()
         sndPlayer.Dispose()
 
-        If IsNumeric(memoF.Text) Then
+        If IsNumeric(Cell.Text) Then
             Dim rStr As String = ""
             For i = 1 To 9
                 Dim TmpCon As Control = FindControl(Me, "N" & N.ToString & "L" & i.ToString)
@@ -70,10 +70,10 @@ Partial Public Class Form1
             If rStr.Length = 2 Then
                 MemoUndo(N)
                 ClearMemoNum(N)
-                If memoF.Text = rStr.Substring(0, 1) Then
-                    memoF.Text = rStr.Substring(1, 1)
+                If Cell.Text = rStr.Substring(0, 1) Then
+                    Cell.Text = rStr.Substring(1, 1)
                 Else
-                    memoF.Text = rStr.Substring(0, 1)
+                    Cell.Text = rStr.Substring(0, 1)
                 End If
                 Exit Sub
             End If
@@ -86,7 +86,7 @@ Partial Public Class Form1
         ' The fourth output is the box number, named Mx as in CheckZenMasu; it is later handed to
         ' CheckPossibleNumber.
         GetLandC(N, L, C, Mx)
-        Dim InSuujiA As String = memoF.Text.Trim
+        Dim InSuujiA As String = Cell.Text.Trim
         If InMode = 1 Then
         Else
             If MemoMode = 1 Then
@@ -101,19 +101,19 @@ Partial Public Class Form1
             If InSuuji <> InSuujiA Then
                 ' Only cells shown in black are overwritten; for any other colour only LblReset
                 ' runs and processing goes on to the highlight logic.
-                If memoF.ForeColor = Color.Black Then
+                If Cell.ForeColor = Color.Black Then
                     RecMemoL(N, PreS)
                     MemoUndo(N)
                     ClearMemoNum(N)
                     ' "10" is the erase entry: the cell is emptied and no notes are struck from
                     ' its row, column or box.
                     If InSuuji = "10" Then
-                        memoF.Text = ""
+                        Cell.Text = ""
                     Else
-                        memoF.Text = InSuuji
+                        Cell.Text = InSuuji
                         MemoUpdate(N, InSuuji)
                     End If
-                    memoF.BackColor = Color.White
+                    Cell.BackColor = Color.White
                     LblReset(Integer.Parse(InSuuji))
                     CheckTotal()
                     Exit Sub
@@ -124,14 +124,14 @@ Partial Public Class Form1
         End If
         Application.DoEvents()
         If HojoLevel = 0 Then
-            If memoF.BackColor = Color.YellowGreen Then
-                memoF.BackColor = Color.White
+            If Cell.BackColor = Color.YellowGreen Then
+                Cell.BackColor = Color.White
             Else
                 ' The first click in this mode marks one end of a run; the second paints the run
                 ' and clears PrevPos. Clicking a cell that is already green only turns it white
                 ' and leaves PrevPos as it is.
                 If PrevPos = 0 Then
-                    memoF.BackColor = Color.YellowGreen
+                    Cell.BackColor = Color.YellowGreen
                     PrevPos = N
                 Else
                     Dim bskip As Integer
@@ -160,25 +160,25 @@ Partial Public Class Form1
                 End If
             End If
         Else
-            If IsNumeric(memoF.Text) Then
+            If IsNumeric(Cell.Text) Then
                 If HojoLevel = 1 Then
-                    If memoF.BackColor = Color.Yellow Then
+                    If Cell.BackColor = Color.Yellow Then
                         ClearColor()
                         Exit Sub
                     Else
                         ' Another cell with the same digit adds to the current highlight; a
                         ' different digit starts a new one.
-                        If memoF.Text.Trim = PreviousSuuji Then
+                        If Cell.Text.Trim = PreviousSuuji Then
                             ChangeBC(N)
                         Else
                             ClearColor()
                             ChangeBC(N)
                         End If
                     End If
-                    PreviousSuuji = memoF.Text.Trim
+                    PreviousSuuji = Cell.Text.Trim
                 End If
                 If HojoLevel > 1 Then
-                    If memoF.BackColor = Color.Yellow Then
+                    If Cell.BackColor = Color.Yellow Then
                         ClearColor()
                     Else
                         ClearColor()
@@ -191,8 +191,8 @@ Partial Public Class Form1
                         Next
                         searchLen = 0
                         For i = 1 To 81
-                            memoF = FindControl(Me, "Num" & i.ToString)
-                            If memoF.Text.Trim = InSuujiA Then
+                            Cell = FindControl(Me, "Num" & i.ToString)
+                            If Cell.Text.Trim = InSuujiA Then
                                 searchLen = searchLen + 1
                                 ' On Error Resume Next stays in effect for the rest of the
                                 ' procedure; only the HojoLevel > 2 path resets it.

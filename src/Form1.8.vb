@@ -178,17 +178,17 @@ Partial Public Class Form1
         AnyChange = 0
         For RedHensu As Integer = 1 To 81
             For RedJ As Integer = 1 To 9
-                Dim yuku As Control = FindControl(Me, "N" & RedHensu.ToString & "L" & RedJ.ToString)
-                If yuku.BackColor = Color.Red Then
-                    Dim sendo As Control = FindControl(Me, "Num" & RedHensu.ToString)
+                Dim Note As Control = FindControl(Me, "N" & RedHensu.ToString & "L" & RedJ.ToString)
+                If Note.BackColor = Color.Red Then
+                    Dim Cell As Control = FindControl(Me, "Num" & RedHensu.ToString)
                     MemoUndo(RedHensu)
                     ' ClearMemoNum turns all nine notes of this cell white, so a second red note
                     ' in the same cell is not applied. It leaves the note text unchanged, so the
                     ' line below still reads the value.
                     ClearMemoNum(RedHensu)
-                    sendo.Text = yuku.Text
-                    sendo.Cursor = Cursors.Default
-                    sendo.BackColor = Color.Yellow
+                    Cell.Text = Note.Text
+                    Cell.Cursor = Cursors.Default
+                    Cell.BackColor = Color.Yellow
                     CheckTotal()
                     AnyChange = 1
                 End If
@@ -214,14 +214,14 @@ Partial Public Class Form1
         For RedI = 1 To 73 Step 9
 
             For i = RedI To RedI + 8
-                Dim sendo As Control = FindControl(Me, "Num" & i.ToString)
-                If sendo.Text = Suuji Then
+                Dim Cell As Control = FindControl(Me, "Num" & i.ToString)
+                If Cell.Text = Suuji Then
                     ' The unit already holds Suuji: Dark is set past 1 so that nothing is placed.
                     Dark = 2
                     Exit For
                 End If
-                If sendo.BackColor <> Color.YellowGreen Then
-                    If Not IsNumeric(sendo.Text) Then
+                If Cell.BackColor <> Color.YellowGreen Then
+                    If Not IsNumeric(Cell.Text) Then
                         Dark = Dark + 1
                         Dark2 = i
                         ' Once Dark passes 1 it can only grow, so this unit cannot yield a
@@ -254,13 +254,13 @@ Partial Public Class Form1
         'タテ
         For RedI = 1 To 9
             For i = RedI To 81 Step 9
-                Dim sendo As Control = FindControl(Me, "Num" & i.ToString)
-                If sendo.Text = Suuji Then
+                Dim Cell As Control = FindControl(Me, "Num" & i.ToString)
+                If Cell.Text = Suuji Then
                     Dark = 2
                     Exit For
                 End If
-                If sendo.BackColor <> Color.YellowGreen Then
-                    If Not IsNumeric(sendo.Text) Then
+                If Cell.BackColor <> Color.YellowGreen Then
+                    If Not IsNumeric(Cell.Text) Then
                         Dark = Dark + 1
                         Dark2 = i
                         If Dark > 1 Then
@@ -290,13 +290,13 @@ Partial Public Class Form1
         For RedI = 1 To 9 Step 3
             For RedJ = RedI To RedI + 54 Step 27
                 For i = RedJ To RedJ + 2
-                    Dim sendo As Control = FindControl(Me, "Num" & i.ToString)
-                    If sendo.Text = Suuji Then
+                    Dim Cell As Control = FindControl(Me, "Num" & i.ToString)
+                    If Cell.Text = Suuji Then
                         Dark = 2
                         Exit For
                     End If
-                    If sendo.BackColor <> Color.YellowGreen Then
-                        If Not IsNumeric(sendo.Text) Then
+                    If Cell.BackColor <> Color.YellowGreen Then
+                        If Not IsNumeric(Cell.Text) Then
                             Dark = Dark + 1
                             Dark2 = i
                             If Dark > 1 Then
@@ -308,13 +308,13 @@ Partial Public Class Form1
                     End If
                 Next
                 For i = RedJ + 9 To RedJ + 11
-                    Dim sendo As Control = FindControl(Me, "Num" & i.ToString)
-                    If sendo.Text = Suuji Then
+                    Dim Cell As Control = FindControl(Me, "Num" & i.ToString)
+                    If Cell.Text = Suuji Then
                         Dark = 2
                         Exit For
                     End If
-                    If sendo.BackColor <> Color.YellowGreen Then
-                        If Not IsNumeric(sendo.Text) Then
+                    If Cell.BackColor <> Color.YellowGreen Then
+                        If Not IsNumeric(Cell.Text) Then
                             Dark = Dark + 1
                             Dark2 = i
                             If Dark > 1 Then
@@ -324,13 +324,13 @@ Partial Public Class Form1
                     End If
                 Next
                 For i = RedJ + 18 To RedJ + 20
-                    Dim sendo As Control = FindControl(Me, "Num" & i.ToString)
-                    If sendo.Text = Suuji Then
+                    Dim Cell As Control = FindControl(Me, "Num" & i.ToString)
+                    If Cell.Text = Suuji Then
                         Dark = 2
                         Exit For
                     End If
-                    If sendo.BackColor <> Color.YellowGreen Then
-                        If Not IsNumeric(sendo.Text) Then
+                    If Cell.BackColor <> Color.YellowGreen Then
+                        If Not IsNumeric(Cell.Text) Then
                             Dark = Dark + 1
                             Dark2 = i
                             If Dark > 1 Then
@@ -549,19 +549,19 @@ Partial Public Class Form1
             For i = l To 81 Step 9
                 If Not IsNumeric(FindControl(Me, "Num" & i.ToString).Text) Then
                     For j = 1 To 9
-                        Dim sendo As Control = FindControl(Me, "N" & i.ToString & "L" & j.ToString)
-                        If sendo.Visible = True And sendo.BackColor = Color.Red Then
-                            If AkakuHajimeniTate.Contains(sendo.Text) Then
+                        Dim Note As Control = FindControl(Me, "N" & i.ToString & "L" & j.ToString)
+                        If Note.Visible = True And Note.BackColor = Color.Red Then
+                            If AkakuHajimeniTate.Contains(Note.Text) Then
 
                                 If HojoLevel < 4 Then
 
-                                    MsgBox("縦列 " & l.ToString & " に " & sendo.Text & " が重複")
+                                    MsgBox("縦列 " & l.ToString & " に " & Note.Text & " が重複")
                                 End If
 
                                 Resulti = "NG"
                                 Exit Sub
                             End If
-                            AkakuHajimeniTate = AkakuHajimeniTate & sendo.Text
+                            AkakuHajimeniTate = AkakuHajimeniTate & Note.Text
                         End If
                     Next
                 End If
@@ -599,7 +599,7 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub ReadMondai(ByVal MondaiFile As String)
         Dim i, j As Integer
-        Dim sendo As Control
+        Dim Cell As Control
         Dim k As Integer
         Dim Line As String
         Dim Outi As String()
@@ -618,20 +618,20 @@ Partial Public Class Form1
                 Outi = Line.Split(",")
                 For j = 1 To 9
                     k = k + 1
-                    sendo = FindControl(Me, "Num" & k.ToString)
+                    Cell = FindControl(Me, "Num" & k.ToString)
 
                     If Line.Length > 9 Then
-                        sendo.Text = Outi(j - 1)
+                        Cell.Text = Outi(j - 1)
                     Else
-                        sendo.Text = Line.Substring(j - 1, 1)
+                        Cell.Text = Line.Substring(j - 1, 1)
                     End If
-                    If IsNumeric(sendo.Text) Then
-                        sendo.ForeColor = Color.Blue
+                    If IsNumeric(Cell.Text) Then
+                        Cell.ForeColor = Color.Blue
                     Else
-                        sendo.Text = ""
-                        sendo.ForeColor = Color.Black
+                        Cell.Text = ""
+                        Cell.ForeColor = Color.Black
                     End If
-                    sendo.BackColor = Color.White
+                    Cell.BackColor = Color.White
                 Next
             Next
         Loop
@@ -686,12 +686,12 @@ L0:
 
     Public Sub ClearMemoNum(ByVal N As Integer)
         Dim j As Integer
-        Dim sendo As Control
+        Dim Note As Control
         For j = 1 To 9
-            sendo = FindControl(Me, "N" & N.ToString & "L" & j.ToString)
+            Note = FindControl(Me, "N" & N.ToString & "L" & j.ToString)
 
-            sendo.Visible = False
-            sendo.BackColor = Color.White
+            Note.Visible = False
+            Note.BackColor = Color.White
         Next
     End Sub
 
@@ -730,8 +730,8 @@ L0:
             block = ""
             For j = i * 9 - 8 To i * 9
 
-                Dim sendo As Control = FindControl(Me, "Num" & j.ToString)
-                yoko = yoko & sendo.Text
+                Dim Cell As Control = FindControl(Me, "Num" & j.ToString)
+                yoko = yoko & Cell.Text
                 ' block collects block i three cells per row; block 5, for example, is 31-33,
                 ' 40-42 and 49-51.
                 block = block & FindControl(Me, "Num" & (((i - 1) \ 3) * 27 + ((i - 1) Mod 3) * 3 + ((j - i * 9 + 8) \ 3) * 9 + (j - 1) Mod 3 + 1).ToString).Text
@@ -752,8 +752,8 @@ L0:
             tate = ""
             ' j, j+9, up to j+72 walks one column; for j = 2 that is cells 2, 11, up to 74.
             For i = j To j + 72 Step 9
-                Dim sendo As Control = FindControl(Me, "Num" & i.ToString)
-                tate = tate & sendo.Text
+                Dim Cell As Control = FindControl(Me, "Num" & i.ToString)
+                tate = tate & Cell.Text
             Next
             For k = 1 To 9
                 If tate.Length - tate.Replace(k.ToString, "").Length <> 1 Then
