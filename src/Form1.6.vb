@@ -14,8 +14,7 @@ Partial Public Class Form1
         Blocks.Add(New Integer() {61, 62, 63, 70, 71, 72, 79, 80, 81})
 
         For i As Integer = 1 To 81
-            Dim obj As Control = FindControl(Me, "Num" + i.ToString)
-            obj.Font = New Font("Yu Gothic UI", 26, FontStyle.Bold)
+            FindControl(Me, "Num" + i.ToString).Font = New Font("Yu Gothic UI", 26, FontStyle.Bold)
             For j As Integer = 1 To 9
                 ' Each cell has nine pencil-mark labels, N{cell}L{digit}, which all start hidden.
                 ' Later code reads visibility as "this digit is a candidate".
@@ -143,8 +142,7 @@ Partial Public Class Form1
     Sub RecMemoL(N As Integer, ByRef MLabels As String)
 
         For i As Integer = 1 To 9
-            Dim obj2 As Control = FindControl(Me, "N" + N.ToString + "L" + i.ToString)
-            If obj2.Visible = True Then
+            If FindControl(Me, "N" + N.ToString + "L" + i.ToString).Visible = True Then
                 MLabels = MLabels + i.ToString
             End If
         Next

@@ -12,8 +12,7 @@ Partial Public Class Form1
             InSuuji = KateP(1).Substring(1, 1)
             InMode = 1
             ProcThis(KillPosi)
-            Dim binn As Control = FindControl(Me, "Num" & KillPosi.ToString)
-            binn.BackColor = Color.Aqua
+            FindControl(Me, "Num" & KillPosi.ToString).BackColor = Color.Aqua
             Button8.PerformClick()
         Else
             ProcThis(KillPosi)
@@ -47,21 +46,18 @@ Partial Public Class Form1
         Dim JudgeRed As Integer
         Dim PreS As String = ""
         Dim Cell As Control
-        Dim sC As Control
 
         Cell = FindControl(Me, "Num" & N.ToString)
         ' The sound plays synchronously, so every click waits for it to finish before the board
         ' changes.
-        Dim strR As System.IO.Stream = My.Resources.Resource1.putting_a_mobile_phone
-        Dim sndPlayer As New System.Media.SoundPlayer(strR)
+        Dim sndPlayer As New System.Media.SoundPlayer(My.Resources.Resource1.putting_a_mobile_phone)
         sndPlayer.PlaySync()
         sndPlayer.Dispose()
 
         If IsNumeric(Cell.Text) Then
             Dim rStr As String = ""
             For i = 1 To 9
-                Dim TmpCon As Control = FindControl(Me, "N" & N.ToString & "L" & i.ToString)
-                If TmpCon.Visible Then
+                If FindControl(Me, "N" & N.ToString & "L" & i.ToString).Visible Then
                     rStr = rStr & i.ToString
                 End If
             Next
@@ -153,8 +149,7 @@ Partial Public Class Form1
                     ' When the gap is 9 or more but not a multiple of 9, painting ends at the last
                     ' column cell before N, e.g. 5 to 30 paints 5, 14, 23.
                     For i = PrevPos To N Step bskip
-                        sC = FindControl(Me, "Num" & i.ToString)
-                        sC.BackColor = Color.YellowGreen
+                        FindControl(Me, "Num" & i.ToString).BackColor = Color.YellowGreen
                     Next
                     PrevPos = 0
                 End If
@@ -213,12 +208,10 @@ Partial Public Class Form1
                 End If
             Else
                 If HojoLevel = 1 Then
-                    Dim memoL As Control
                     ' If the empty cell shows any note, the click clears them all; only a cell
                     ' with no notes is refilled with its possible digits.
                     For i = 1 To 9
-                        memoL = FindControl(Me, "N" & N.ToString & "L" & i.ToString)
-                        If memoL.Visible Then
+                        If FindControl(Me, "N" & N.ToString & "L" & i.ToString).Visible Then
                             ClearMemoNum(N)
                             Exit Sub
                         End If
@@ -378,9 +371,7 @@ Partial Public Class Form1
         Dim Mx As Integer
         Dim Possi As String = ""
         For j = 1 To 81
-            Dim konp As Control
-            konp = FindControl(Me, "Num" & j.ToString)
-            If Not IsNumeric(konp.Text) Then
+            If Not IsNumeric(FindControl(Me, "Num" & j.ToString).Text) Then
                 For ii = 1 To 9
                     If FindControl(Me, "N" & j.ToString & "L" & ii.ToString).Visible Then
                         ClearMemoNum(j)
@@ -411,9 +402,8 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub StrMemo()
         For i = 1 To 81
-            Dim conL As Control = FindControl(Me, "Num" & i.ToString)
             LabelMemo(i) = ""
-            If Not (IsNumeric(conL.Text)) Then
+            If Not (IsNumeric(FindControl(Me, "Num" & i.ToString).Text)) Then
                 For j = 1 To 9
                     If FindControl(Me, "N" & i.ToString & "L" & j.ToString).Visible Then
                         LabelMemo(i) &= j.ToString
@@ -431,8 +421,7 @@ Partial Public Class Form1
     Public Sub RestrMemo()
         For i = 1 To 81
             Dim cont As Control
-            Dim conL As Control = FindControl(Me, "Num" & i.ToString)
-            If Not (IsNumeric(conL.Text)) Then
+            If Not (IsNumeric(FindControl(Me, "Num" & i.ToString).Text)) Then
                 For j = 1 To 9
                     cont = FindControl(Me, "N" & i.ToString & "L" & j.ToString)
                     If LabelMemo(i).Contains(j.ToString) Then
@@ -564,8 +553,7 @@ Partial Public Class Form1
         ' then copied back in the same order, so Blocks(i) must hold exactly nine cell numbers.
         For i = 0 To 8
             Dim Sstr As Integer = 0
-            Dim values() As Integer = Blocks(i)
-            For Each index As Integer In values
+            For Each index As Integer In Blocks(i)
                 Sstr = Sstr + 1
                 TempMemo(Sstr) = LabelMemo(index)
             Next
@@ -718,8 +706,7 @@ Partial Public Class Form1
         Next
         For i = 0 To 8
             Dim Sstr As Integer = 0
-            Dim values() As Integer = Blocks(i)
-            For Each index As Integer In values
+            For Each index As Integer In Blocks(i)
                 Sstr = Sstr + 1
                 TempMemo(Sstr) = LabelMemo(index)
             Next
@@ -807,8 +794,7 @@ Partial Public Class Form1
         Next
         For i = 0 To 8
             Dim Sstr As Integer = 0
-            Dim values() As Integer = Blocks(i)
-            For Each index As Integer In values
+            For Each index As Integer In Blocks(i)
                 Sstr = Sstr + 1
                 TempMemo(Sstr) = LabelMemo(index)
             Next

@@ -730,8 +730,7 @@ L0:
             block = ""
             For j = i * 9 - 8 To i * 9
 
-                Dim Cell As Control = FindControl(Me, "Num" & j.ToString)
-                yoko = yoko & Cell.Text
+                yoko = yoko & FindControl(Me, "Num" & j.ToString).Text
                 ' block collects block i three cells per row; block 5, for example, is 31-33,
                 ' 40-42 and 49-51.
                 block = block & FindControl(Me, "Num" & (((i - 1) \ 3) * 27 + ((i - 1) Mod 3) * 3 + ((j - i * 9 + 8) \ 3) * 9 + (j - 1) Mod 3 + 1).ToString).Text
@@ -752,8 +751,7 @@ L0:
             tate = ""
             ' j, j+9, up to j+72 walks one column; for j = 2 that is cells 2, 11, up to 74.
             For i = j To j + 72 Step 9
-                Dim Cell As Control = FindControl(Me, "Num" & i.ToString)
-                tate = tate & Cell.Text
+                tate = tate & FindControl(Me, "Num" & i.ToString).Text
             Next
             For k = 1 To 9
                 If tate.Length - tate.Replace(k.ToString, "").Length <> 1 Then

@@ -311,12 +311,10 @@ Partial Public Class Form1
 
     End Sub
     Sub CursorDefault()
-        Dim OBJ As Control
         Dim I As Integer
 
         For I = 1 To 81
-            OBJ = FindControl(Me, "Num" & I.ToString)
-            OBJ.Cursor = Cursors.Default
+            FindControl(Me, "Num" & I.ToString).Cursor = Cursors.Default
 
         Next I
     End Sub
@@ -375,8 +373,7 @@ Partial Public Class Form1
         Else
             ' A correct full board is painted entirely OrangeRed before the sound plays.
             For I = 1 To 81
-                Dim OBJ As Control = FindControl(Me, "Num" & I.ToString)
-                OBJ.BackColor = Color.OrangeRed
+                FindControl(Me, "Num" & I.ToString).BackColor = Color.OrangeRed
             Next
             Dim SP As New System.Media.SoundPlayer(My.Resources.Resource1.crrect_answer3)
             SP.PlaySync()
@@ -574,10 +571,8 @@ Partial Public Class Form1
     Shared Sub GetLandC(ByVal B As Integer, ByRef LineN As Integer, ByRef Colum As Integer, ByRef Block As Integer)
 
         Dim F As Double
-        Dim W As Integer
-        W = B
 
-        F = W / 9
+        F = B / 9
         If F <= 1 Then
             LineN = 1
         ElseIf F <= 2 Then
@@ -598,7 +593,7 @@ Partial Public Class Form1
             LineN = 9
         End If
 
-        Select Case W Mod 9
+        Select Case B Mod 9
             Case 0
                 Colum = 9
             Case 1
