@@ -4,8 +4,6 @@ Option Infer On
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     ''' <summary>
     ''' Upper bounds are inclusive, so each undo array holds 101 entries, indices 0 to 100.
     ''' </summary>

@@ -145,7 +145,7 @@ Partial Public Class Form1
             If TempMemoM1 <> 0 Then
                 Exit For
             End If
-            'NakedTがひかっかったか？
+            'NakedQがひかっかったか？
         Next
         If TempMemoM1 <> 0 Then
             For TempMemoI1 As Integer = 1 To 9
